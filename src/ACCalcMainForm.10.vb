@@ -307,7 +307,7 @@ Partial Public Class ACCalcMainForm
 
     End Sub
 
-    Private Sub LoadSalvageMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadSalvageMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadSalvageMenuItem.Click
         LoadSalvageFile()
 
     End Sub
@@ -844,4 +844,141 @@ Partial Public Class ACCalcMainForm
 
 #End Region
 
+#Region "    Load the Skill Point and Salvage files"
+    Private Sub LoadSkillLevelsFile()
+        Dim FileName As String
+        Dim Lines() As String
+        Try
+            Lines = ReadDataFile("Open - Skill Point Levels File", FileName)
+            If Not Lines Is Nothing Then
+                SetSkillLevels(Lines)
+                ExpFilesListBoxDataTab.SelectedIndex = 5
+                INIFile.DefaultPath = ACCalcSharedClass.GetPath(FileName)
+                MsgBox("The Skill Point Levels file: " & ACCalcSharedClass.GetFileName(FileName) & " has been loaded.")
+            End If
+        Catch
+            MsgBox("The file: " & ACCalcSharedClass.GetFileName(FileName) & " was not loaded properly.")
+        End Try
+    End Sub
+
+    Private Sub LoadBonusSkillLevelsFile()
+        Dim FileName As String
+        Dim Lines() As String
+        Try
+            Lines = ReadDataFile("Open - Bonus Skill Point Levels File", FileName)
+            If Not Lines Is Nothing Then
+                SetBonusSkillLevels(Lines)
+                ExpFilesListBoxDataTab.SelectedIndex = 6
+                INIFile.DefaultPath = ACCalcSharedClass.GetPath(FileName)
+                MsgBox("The Bonus Skill Point Levels file: " & ACCalcSharedClass.GetFileName(FileName) & " has been loaded.")
+            End If
+        Catch
+            MsgBox("The file: " & ACCalcSharedClass.GetFileName(FileName) & " was not loaded properly.")
+        End Try
+    End Sub
+
+    Private Sub LoadSalvageFile()
+        Dim FileName As String
+        Dim Lines() As String
+        Try
+            Lines = ReadDataFile("Open - Salvage File", FileName)
+            If Not Lines Is Nothing Then
+                SetSalvage(Lines)
+                INIFile.DefaultPath = ACCalcSharedClass.GetPath(FileName)
+                MsgBox("The Salvage file: " & ACCalcSharedClass.GetFileName(FileName) & " has been loaded.")
+            End If
+        Catch
+            MsgBox("The file: " & ACCalcSharedClass.GetFileName(FileName) & " was not loaded properly.")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Asks for a Data menu file and returns its lines, or Nothing when the dialog is cancelled.
+    ''' </summary>
+    Private Function ReadDataFile(ByVal title As String, ByRef fileName As String) As String()
+        Dim LoadFile As New OpenFileDialog()
+
+        LoadFile.Title = title
+        LoadFile.CheckFileExists = True
+        LoadFile.CheckPathExists = True
+        LoadFile.AddExtension = True
+        LoadFile.DefaultExt = ".txt"
+        LoadFile.InitialDirectory = INIFile.DefaultPath
+        LoadFile.Filter = "Data Files (*.txt)|*.txt"
+        LoadFile.ValidateNames = True
+
+        If LoadFile.ShowDialog() = DialogResult.OK Then
+            fileName = LoadFile.FileName
+            ReadDataFile = File.ReadAllLines(fileName)
+        End If
+
+        LoadFile.Dispose()
+    End Function
+
+    ''' <summary>
+    ''' Each line holds the level at which one more skill point is earned. The points of every
+    ''' level are worked out before any table is replaced, so a line that is not a number leaves
+    ''' the old tables in place.
+    ''' </summary>
+    Public Sub SetSkillLevels(ByVal Lines() As String)
+        Dim Levels(Lines.Length - 1) As Integer
+        Dim NetPoints(UBound(INIFile.GlobalValues.NetLevelSkillPoints)) As Integer
+        Dim I, J As Integer
+
+        For I = 0 To Lines.Length - 1
+            Levels(I) = CInt(Lines(I))
+        Next I
+        For I = 0 To UBound(NetPoints)
+            NetPoints(I) = INIFile.GlobalValues.RulesValues.InitialSkillPoints
+            For J = 0 To Lines.Length - 1
+                If Levels(J) <= I + 1 Then NetPoints(I) += 1
+            Next J
+        Next I
+
+        INIFile.GlobalValues.SkillLevels = Levels
+        INIFile.GlobalValues.NetLevelSkillPoints = NetPoints
+        INIFile.GlobalValues.RulesValues.MaxLevelSkillPoints = Lines.Length
+    End Sub
+
+    ''' <summary>
+    ''' Each line holds the level at which one more bonus skill point can be had.
+    ''' </summary>
+    Public Sub SetBonusSkillLevels(ByVal Lines() As String)
+        Dim Levels(Lines.Length - 1) As Integer
+        Dim I As Integer
+
+        For I = 0 To Lines.Length - 1
+            Levels(I) = CInt(Lines(I))
+        Next I
+
+        INIFile.GlobalValues.BonusSkillLevels = Levels
+        INIFile.GlobalValues.RulesValues.MaxBonusSkillPoints = Lines.Length
+    End Sub
+
+    ''' <summary>
+    ''' Each line holds one salvage: name, difficulty, imbue (True or False) and description,
+    ''' separated by commas. The description may hold commas of its own.
+    ''' </summary>
+    Public Sub SetSalvage(ByVal Lines() As String)
+        Dim NewSalvage(Lines.Length - 1) As ACCalcSalvageClass
+        Dim Fields() As String
+        Dim I As Integer
+
+        For I = 0 To Lines.Length - 1
+            Fields = Lines(I).Split(New Char() {","c}, 4)
+            NewSalvage(I) = New ACCalcSalvageClass
+            NewSalvage(I).Name = Fields(0).Trim()
+            NewSalvage(I).Diff = CInt(Fields(1))
+            NewSalvage(I).Imbue = CBool(Fields(2))
+            NewSalvage(I).Description = Fields(3).Trim()
+        Next I
+
+        INIFile.GlobalValues.Salvage = NewSalvage
+        INIFile.GlobalValues.RulesValues.NSalvage = Lines.Length
+        LoadSalvageNames()
+    End Sub
+
+#End Region
+
 End Class
+

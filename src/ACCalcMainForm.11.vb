@@ -194,6 +194,125 @@ Partial Public Class ACCalcMainForm
     End Sub
 #End Region
 
+#Region "Character List"
+    '#####################################################################
+    '##-------Handles the character list buttons of both tabs-------------
+    '#####################################################################
+    Private Sub NewMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewMenuItem.Click
+        If CharChangesAccepted() Then
+            If Not CharSetChanged OrElse MsgBox("The character set has been changed. Continue?", MsgBoxStyle.OkCancel, Nothing) = MsgBoxResult.Ok Then
+                CurrentCharSet = New ACCalcCharSetClass
+                CharSetChanged = False
+                StartNewChar()
+            End If
+        End If
+    End Sub
+    Private Sub NewCharButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewButtonCharTab.Click, NewButtonExpTab.Click
+        If CharChangesAccepted() Then
+            StartNewChar()
+        End If
+    End Sub
+    Private Sub SaveCharButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButtonCharTab.Click, SaveButtonExpTab.Click
+        ' A character that is not in the set yet goes at the end and keeps that position as Index.
+        If CurrentChar.Index = -1 Then
+            CurrentChar.Index = CurrentCharSet.NChars
+            CurrentCharSet.NChars += 1
+            ReDim Preserve CurrentCharSet.Chars(CurrentCharSet.NChars - 1)
+        End If
+        CurrentCharSet.Chars(CurrentChar.Index) = CType(ACCalcSharedClass.CloneObject(CurrentChar), ACCalcCharClass)
+        CharSetChanged = True
+        OriginalChar = CType(ACCalcSharedClass.CloneObject(CurrentChar), ACCalcCharClass)
+        LoadCharLists(CurrentChar.Index)
+    End Sub
+    Private Sub LoadCharButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadButtonCharTab.Click, LoadButtonExpTab.Click
+        Dim i As Integer = SelectedCharIndex(sender)
+        If i <> -1 AndAlso CharChangesAccepted() Then
+            CurrentChar = CType(ACCalcSharedClass.CloneObject(CurrentCharSet.Chars(i)), ACCalcCharClass)
+            UpdateAll()
+            OriginalChar = CType(ACCalcSharedClass.CloneObject(CurrentChar), ACCalcCharClass)
+            LoadCharLists(i)
+        End If
+    End Sub
+    Private Sub DeleteCharButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteButtonCharTab.Click, DeleteButtonExpTab.Click
+        Dim i As Integer = SelectedCharIndex(sender)
+        Dim j As Integer
+        If i <> -1 Then
+            For j = i To CurrentCharSet.NChars - 2
+                CurrentCharSet.Chars(j) = CurrentCharSet.Chars(j + 1)
+                CurrentCharSet.Chars(j).Index = j
+            Next
+            CurrentCharSet.NChars -= 1
+            ReDim Preserve CurrentCharSet.Chars(CurrentCharSet.NChars - 1)
+            ' The current character follows its stored copy, and is no longer in the set when that copy is deleted.
+            If CurrentChar.Index = i Then
+                CurrentChar.Index = -1
+            ElseIf CurrentChar.Index > i Then
+                CurrentChar.Index -= 1
+            End If
+            OriginalChar.Index = CurrentChar.Index
+            CharSetChanged = True
+            LoadCharLists(-1)
+        End If
+    End Sub
+    Private Sub UpCharButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UpButtonCharTab.Click, UpButtonExpTab.Click
+        Dim i As Integer = SelectedCharIndex(sender)
+        If i > 0 Then
+            SwapChars(i, i - 1)
+        End If
+    End Sub
+    Private Sub DownCharButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DownButtonCharTab.Click, DownButtonExpTab.Click
+        Dim i As Integer = SelectedCharIndex(sender)
+        If i <> -1 And i < CurrentCharSet.NChars - 1 Then
+            SwapChars(i, i + 1)
+        End If
+    End Sub
+    Private Sub SwapChars(ByVal i As Integer, ByVal j As Integer)
+        Dim temp As ACCalcCharClass = CurrentCharSet.Chars(i)
+        CurrentCharSet.Chars(i) = CurrentCharSet.Chars(j)
+        CurrentCharSet.Chars(j) = temp
+        CurrentCharSet.Chars(i).Index = i
+        CurrentCharSet.Chars(j).Index = j
+        If CurrentChar.Index = i Then
+            CurrentChar.Index = j
+        ElseIf CurrentChar.Index = j Then
+            CurrentChar.Index = i
+        End If
+        OriginalChar.Index = CurrentChar.Index
+        CharSetChanged = True
+        LoadCharLists(j)
+    End Sub
+    Private Function SelectedCharIndex(ByVal sender As Object) As Integer
+        ' Each tab's buttons act on the character selected in that tab's list.
+        If CType(sender, Control).Parent Is CharTab Then
+            Return CharListBoxCharTab.SelectedIndex
+        Else
+            Return CharListBoxExpTab.SelectedIndex
+        End If
+    End Function
+    Private Function CharChangesAccepted() As Boolean
+        Return ACCalcSharedClass.CompareObjectSame(CurrentChar, OriginalChar) OrElse _
+            MsgBox("The character has been changed. Continue?", MsgBoxStyle.OkCancel, Nothing) = MsgBoxResult.Ok
+    End Function
+    Private Sub StartNewChar()
+        CurrentChar = New ACCalcCharClass
+        ACCalcMethodsClass.NewChar(CurrentChar, INIFile.GlobalValues)
+        UpdateAll()
+        OriginalChar = CType(ACCalcSharedClass.CloneObject(CurrentChar), ACCalcCharClass)
+        LoadCharLists(-1)
+    End Sub
+    Public Sub LoadCharLists(ByVal index As Integer)
+        Dim i As Integer
+        CharListBoxCharTab.Items.Clear()
+        CharListBoxExpTab.Items.Clear()
+        For i = 0 To CurrentCharSet.NChars - 1
+            CharListBoxCharTab.Items.Add(CurrentCharSet.Chars(i).Name)
+            CharListBoxExpTab.Items.Add(CurrentCharSet.Chars(i).Name)
+        Next
+        CharListBoxCharTab.SelectedIndex = index
+        CharListBoxExpTab.SelectedIndex = index
+    End Sub
+#End Region
+
     Public Sub UpdateAll()
         Dim i As Integer
         Dim j As Integer
@@ -515,7 +634,7 @@ Partial Public Class ACCalcMainForm
         '############# Augs
         '#########################################################################
         CurrentOtherBoxAugTab.Text = CStr(CurrentChar.Augs(INIFile.GlobalValues.NAugs - 1).Exp)
-        CurrentOtherBoxAugTab.Text = CStr(CurrentChar.Augs(INIFile.GlobalValues.NAugs - 1).Goal)
+        GoalOtherBoxAugTab.Text = CStr(CurrentChar.Augs(INIFile.GlobalValues.NAugs - 1).Goal)
 #End Region
     End Sub
 

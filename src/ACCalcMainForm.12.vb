@@ -344,7 +344,7 @@ Partial Public Class ACCalcMainForm
     End Sub
 
     'Validating handler, used on tinkerer tab for item work box
-    Private Sub ItemWorkBoxTinkerTab_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub ItemWorkBoxTinkerTab_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ItemWorkBoxTinkerTab.Validating
         'If invalid, reset and display base value, default 8
         If Not (CheckValidDecimal(ItemWorkBoxTinkerTab.Text, 1, 10, True)) Then
             ' Text that is not a number from 1 to 10 is replaced with 8, and the tables are
@@ -372,7 +372,7 @@ Partial Public Class ACCalcMainForm
     End Sub
 
     'Selection event for salvage description (must clear the description and imbue visibility when nothing is selected)
-    Private Sub SalvageDescriptionListBoxTinkerTab_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SalvageDescriptionListBoxTinkerTab_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SalvageDescriptionListBoxTinkerTab.SelectedIndexChanged
         ' An index of -1 means nothing is selected, and all detail fields are cleared.
         If SalvageDescriptionListBoxTinkerTab.SelectedIndex = -1 Then
             SalvageDescriptionBoxTinkerTab.Text = ""

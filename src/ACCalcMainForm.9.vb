@@ -74,11 +74,10 @@ Partial Public Class ACCalcMainForm
                 End If
         End Select
         ' Only the first five rows are tied to a skill, Skills(25) to Skills(29). Either box on
-        ' those rows specializes the skill. In every other case UnSpecSkill is called with
-        ' ArrayIndex + 25.
+        ' those rows specializes the skill, and clearing both unspecializes it.
         If ArrayIndex < 5 And (AugsCheckArray(ArrayIndex, 0).Checked Or AugsCheckArray(ArrayIndex, 1).Checked) Then
             ACCalcMethodsClass.SpecSkill(CurrentChar, ArrayIndex + 25, INIFile.GlobalValues)
-        Else
+        ElseIf ArrayIndex < 5 Then
             ACCalcMethodsClass.UnSpecSkill(CurrentChar, ArrayIndex + 25, False, INIFile.GlobalValues)
         End If
         ' SpecSkill can leave the skill unspecialized. When it does, both boxes on the row are

@@ -891,12 +891,12 @@ Public Class ACCalcMethodsClass
         Next
 
         For nAugs = 0 To globalvalues.NAugs - 2
-            character.Augs(nAugs).Num = CInt(character.Augs(nAugs).Goal)
+            character.Augs(nAugs).Num += CInt(character.Augs(nAugs).Goal)
             character.Augs(nAugs).Goal = 0
         Next
 
-        ' The last entry's goal is an experience amount and goes into Exp rather than Num.
-        character.Augs(globalvalues.NAugs - 1).Exp = character.Augs(globalvalues.NAugs - 1).Goal
+        ' The last entry's goal is an experience amount and is added to Exp rather than Num.
+        character.Augs(globalvalues.NAugs - 1).Exp += character.Augs(globalvalues.NAugs - 1).Goal
         character.Augs(globalvalues.NAugs - 1).Goal = 0
         ClearGoalExp(character, globalvalues)
     End Sub

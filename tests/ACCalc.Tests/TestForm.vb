@@ -1,0 +1,22 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the main window as a second start does: from a working folder that already holds
+''' CACCalc.ini, so no message box appears.
+''' </summary>
+Public Module TestForm
+    Public Function Open(Optional ByVal ini As ACCalcMainForm.ACCalcINIFileClass = Nothing) As ACCalcMainForm
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Directory.SetCurrentDirectory(folder)
+        If ini Is Nothing Then ini = New ACCalcMainForm.ACCalcINIFileClass
+        ACCalcSharedClass.SaveObjectFile(Path.Combine(folder, "CACCalc.ini"), ini)
+        Return New ACCalcMainForm
+    End Function
+
+    ' Raises a box's Validating handler, as leaving the box does
+    Public Sub Leave(ByVal form As ACCalcMainForm, ByVal handler As String, ByVal box As TextBox, ByVal text As String)
+        box.Text = text
+        form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, New Object() {box, New ComponentModel.CancelEventArgs})
+    End Sub
+End Module
