@@ -60,6 +60,7 @@
                 Attributes(i).Base = RulesValues.InitialPrimaryAttr \ 6
                 Attributes(i).Net = Attributes(i).Base
                 Attributes(i).GoalNet = Attributes(i).Base
+                Attributes(i).GoalBase = Attributes(i).Base
             End If
         Next
 

@@ -969,7 +969,7 @@ Partial Public Class ACCalcMainForm
             NewSalvage(I) = New ACCalcSalvageClass
             NewSalvage(I).Name = Fields(0).Trim()
             NewSalvage(I).Diff = CInt(Fields(1))
-            NewSalvage(I).Imbue = CBool(Fields(2))
+            NewSalvage(I).Imbue = CBool(Fields(2).Trim())
             NewSalvage(I).Description = Fields(3).Trim()
         Next I
 

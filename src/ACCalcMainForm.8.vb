@@ -258,6 +258,8 @@ Partial Public Class ACCalcMainForm
         Dim strow As Integer = CInt(ExpSkillsLabelArray(i).Index)
         Dim minValue As Integer
         Dim maxValue As Integer
+        ' A hidden row holds no skill (Index -1), and Mono validates hidden boxes too when the form closes.
+        If strow = -1 Then Exit Sub
 
         Select Case j
 
