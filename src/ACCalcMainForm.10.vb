@@ -178,7 +178,7 @@ Partial Public Class ACCalcMainForm
                         'Adds the Net experience
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.NetLevelExp(I), 18, 18, StringAlignment.Far))
                         'Outputs the text
-                        ExpRichTextBoxDataTab.Text += TmpText & Chr(13)
+                        ExpRichTextBoxDataTab.Text += TmpText & vbCrLf
                     Next
                 End If
             Case 1
@@ -195,7 +195,7 @@ Partial Public Class ACCalcMainForm
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.PrimaryAttrExp(I), 18, 18, StringAlignment.Far))
                         'Adds the Net experience
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.NetPrimaryAttrExp(I), 18, 18, StringAlignment.Far))
-                        ExpRichTextBoxDataTab.Text += TmpText & Chr(13)
+                        ExpRichTextBoxDataTab.Text += TmpText & vbCrLf
                     Next
                 End If
 
@@ -209,7 +209,7 @@ Partial Public Class ACCalcMainForm
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.SecondaryAttrExp(I), 18, 18, StringAlignment.Far))
                         'Adds the Net experience
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.NetSecondaryAttrExp(I), 18, 18, StringAlignment.Far))
-                        ExpRichTextBoxDataTab.Text += TmpText & Chr(13)
+                        ExpRichTextBoxDataTab.Text += TmpText & vbCrLf
                     Next
                 End If
 
@@ -223,7 +223,7 @@ Partial Public Class ACCalcMainForm
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.TrainedExp(I), 18, 18, StringAlignment.Far))
                         'Adds the Net experience
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.NetTrainedExp(I), 18, 18, StringAlignment.Far))
-                        ExpRichTextBoxDataTab.Text += TmpText & Chr(13)
+                        ExpRichTextBoxDataTab.Text += TmpText & vbCrLf
                     Next
                 End If
 
@@ -237,7 +237,7 @@ Partial Public Class ACCalcMainForm
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.SpecdExp(I), 18, 18, StringAlignment.Far))
                         'Adds the Net experience
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.NetSpecdExp(I), 18, 18, StringAlignment.Far))
-                        ExpRichTextBoxDataTab.Text += TmpText & Chr(13)
+                        ExpRichTextBoxDataTab.Text += TmpText & vbCrLf
                     Next
                 End If
 
@@ -252,7 +252,7 @@ Partial Public Class ACCalcMainForm
                         TmpText = ACCalcSharedClass.SetStringSize(I + 1, 4, 4, StringAlignment.Far)
                         'Adds the Individual experience
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.SkillLevels(I), 15, 15, StringAlignment.Far))
-                        ExpRichTextBoxDataTab.Text += TmpText & Chr(13)
+                        ExpRichTextBoxDataTab.Text += TmpText & vbCrLf
                     Next
                 End If
 
@@ -265,7 +265,7 @@ Partial Public Class ACCalcMainForm
                         TmpText = ACCalcSharedClass.SetStringSize(I + 1, 4, 4, StringAlignment.Far)
                         'Adds the Individual experience
                         TmpText = String.Concat(TmpText, ACCalcSharedClass.SetStringSize(INIFile.GlobalValues.BonusSkillLevels(I), 5, 5, StringAlignment.Far))
-                        ExpRichTextBoxDataTab.Text += TmpText & Chr(13)
+                        ExpRichTextBoxDataTab.Text += TmpText & vbCrLf
                     Next
                 End If
         End Select

@@ -9,7 +9,8 @@ Public Class DataMenuTests
 
     <Fact> Public Sub SkillPointLevelsMakeThePointsFollowTheLevel()
         form.SetSkillLevels(New String() {"2", "3", "3"})
-        Assert.Equal(3, form.INIFile.GlobalValues.RulesValues.MaxLevelSkillPoints)
+        form.ExpFilesListBoxDataTab.SelectedIndex = 5
+        Assert.Equal("   3" & "3".PadLeft(15), form.ExpRichTextBoxDataTab.Lines(2))
         Leave(form, "LevelBoxExpTab_Validating", form.LevelBoxExpTab, "2")
         Assert.Equal("51", form.PointsAvailBoxCharTab.Text)
         Leave(form, "LevelBoxExpTab_Validating", form.LevelBoxExpTab, "3")
