@@ -846,59 +846,25 @@ Partial Public Class ACCalcMainForm
 
 #Region "    Load the Skill Point and Salvage files"
     Private Sub LoadSkillLevelsFile()
-        Dim FileName As String
-        Dim Lines() As String
-        Try
-            Lines = ReadDataFile("Open - Skill Point Levels File", FileName)
-            If Not Lines Is Nothing Then
-                SetSkillLevels(Lines)
-                ExpFilesListBoxDataTab.SelectedIndex = 5
-                INIFile.DefaultPath = ACCalcSharedClass.GetPath(FileName)
-                MsgBox("The Skill Point Levels file: " & ACCalcSharedClass.GetFileName(FileName) & " has been loaded.")
-            End If
-        Catch
-            MsgBox("The file: " & ACCalcSharedClass.GetFileName(FileName) & " was not loaded properly.")
-        End Try
+        LoadDataFile("Skill Point Levels", AddressOf SetSkillLevels, 5)
     End Sub
 
     Private Sub LoadBonusSkillLevelsFile()
-        Dim FileName As String
-        Dim Lines() As String
-        Try
-            Lines = ReadDataFile("Open - Bonus Skill Point Levels File", FileName)
-            If Not Lines Is Nothing Then
-                SetBonusSkillLevels(Lines)
-                ExpFilesListBoxDataTab.SelectedIndex = 6
-                INIFile.DefaultPath = ACCalcSharedClass.GetPath(FileName)
-                MsgBox("The Bonus Skill Point Levels file: " & ACCalcSharedClass.GetFileName(FileName) & " has been loaded.")
-            End If
-        Catch
-            MsgBox("The file: " & ACCalcSharedClass.GetFileName(FileName) & " was not loaded properly.")
-        End Try
+        LoadDataFile("Bonus Skill Point Levels", AddressOf SetBonusSkillLevels, 6)
     End Sub
 
     Private Sub LoadSalvageFile()
-        Dim FileName As String
-        Dim Lines() As String
-        Try
-            Lines = ReadDataFile("Open - Salvage File", FileName)
-            If Not Lines Is Nothing Then
-                SetSalvage(Lines)
-                INIFile.DefaultPath = ACCalcSharedClass.GetPath(FileName)
-                MsgBox("The Salvage file: " & ACCalcSharedClass.GetFileName(FileName) & " has been loaded.")
-            End If
-        Catch
-            MsgBox("The file: " & ACCalcSharedClass.GetFileName(FileName) & " was not loaded properly.")
-        End Try
+        LoadDataFile("Salvage", AddressOf SetSalvage, -1)
     End Sub
 
     ''' <summary>
-    ''' Asks for a Data menu file and returns its lines, or Nothing when the dialog is cancelled.
+    ''' Asks for a Data menu file, hands its lines to setTable and shows the table on the Data tab
+    ''' (listIndex -1: none), the way the experience loaders do.
     ''' </summary>
-    Private Function ReadDataFile(ByVal title As String, ByRef fileName As String) As String()
+    Private Sub LoadDataFile(ByVal description As String, ByVal setTable As Action(Of String()), ByVal listIndex As Integer)
         Dim LoadFile As New OpenFileDialog()
 
-        LoadFile.Title = title
+        LoadFile.Title = "Open - " & description & " File"
         LoadFile.CheckFileExists = True
         LoadFile.CheckPathExists = True
         LoadFile.AddExtension = True
@@ -908,12 +874,19 @@ Partial Public Class ACCalcMainForm
         LoadFile.ValidateNames = True
 
         If LoadFile.ShowDialog() = DialogResult.OK Then
-            fileName = LoadFile.FileName
-            ReadDataFile = File.ReadAllLines(fileName)
+            Dim FileName As String = LoadFile.FileName
+            Try
+                setTable(File.ReadAllLines(FileName))
+                If listIndex <> -1 Then ExpFilesListBoxDataTab.SelectedIndex = listIndex
+                INIFile.DefaultPath = ACCalcSharedClass.GetPath(FileName)
+                MsgBox("The " & description & " file: " & ACCalcSharedClass.GetFileName(FileName) & " has been loaded.")
+            Catch
+                MsgBox("The file: " & ACCalcSharedClass.GetFileName(FileName) & " was not loaded properly.")
+            End Try
         End If
 
         LoadFile.Dispose()
-    End Function
+    End Sub
 
     ''' <summary>
     ''' Each line holds the level at which one more skill point is earned. The points of every
