@@ -1,11 +1,5 @@
 Public Class CharacterSetTests
-    Implements IDisposable
-
-    Private ReadOnly form As ACCalcMainForm = TestForm.Open()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits MainWindowTests
 
     Private Sub SaveTwoCharacters()
         Leave(form, "CharNameBoxExpTab_Validating", form.CharNameBoxExpTab, "Alpha")

@@ -1,11 +1,5 @@
 Public Class DataMenuTests
-    Implements IDisposable
-
-    Private ReadOnly form As ACCalcMainForm = TestForm.Open()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits MainWindowTests
 
     <Fact> Public Sub SkillPointLevelsMakeThePointsFollowTheLevel()
         form.SetSkillLevels(New String() {"2", "3", "3"})

@@ -1,11 +1,5 @@
 Public Class MainFormTests
-    Implements IDisposable
-
-    Private ReadOnly form As ACCalcMainForm = TestForm.Open()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits MainWindowTests
 
     <Fact> Public Sub StartOpensTheMainWindowWithItsMenuAndTabs()
         Assert.True(form.Visible)

@@ -20,3 +20,16 @@ Public Module TestForm
         form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, New Object() {box, New ComponentModel.CancelEventArgs})
     End Sub
 End Module
+
+''' <summary>
+''' Each test opens its own main window and closes it without the closing questions.
+''' </summary>
+Public MustInherit Class MainWindowTests
+    Implements IDisposable
+
+    Protected ReadOnly form As ACCalcMainForm = TestForm.Open()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+End Class
