@@ -336,8 +336,8 @@ Partial Public Class ACCalcMainForm
 
             Case 0
 
-                ' Only primary rows are editable here. For rows 6 and up, validation always
-                ' cancels.
+                ' Only primary rows are editable here. Rows 6 and up are read-only, so leaving
+                ' them is never cancelled.
                 If i < 6 Then
                     minValue = INIFile.GlobalValues.RulesValues.MinPrimaryAttrBase
                     maxValue = INIFile.GlobalValues.RulesValues.MaxPrimaryAttrBase
@@ -381,7 +381,6 @@ Partial Public Class ACCalcMainForm
                         CharAttrArray(i, j).Text = CStr(CurrentChar.Attributes(i).Base)
                         e.Cancel = True
                     End If
-                Else : e.Cancel = True
                 End If
 
             Case 1 'Special case - handled by SkillsCheck

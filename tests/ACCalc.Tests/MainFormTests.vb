@@ -42,6 +42,7 @@ Public Class SecondStartTests
         ' Closing an unchanged character asks nothing and writes the INI back.
         form.UseXMLMenutItem.PerformClick()
         form.Close()
+        Assert.True(form.IsDisposed)
         Assert.False(CType(ACCalcSharedClass.LoadObjectFile("CACCalc.ini"), ACCalcMainForm.ACCalcINIFileClass).UseXML)
     End Sub
 End Class
