@@ -170,9 +170,11 @@ Partial Public Class ACCalcMainForm
         Dim i As Integer
         ' Only current values go back to base. Goals are left unchanged.
         For i = 0 To INIFile.GlobalValues.NAttr - 1
+            GetAttrBase(CurrentChar, i, INIFile.GlobalValues)
             CurrentChar.Attributes(i).Net = CurrentChar.Attributes(i).Base
         Next i
         For i = 0 To INIFile.GlobalValues.NSkills - 1
+            GetSkillBase(CurrentChar, i, INIFile.GlobalValues)
             CurrentChar.Skills(i).Net = CurrentChar.Skills(i).Base
         Next i
 

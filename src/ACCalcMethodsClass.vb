@@ -58,8 +58,8 @@ Public Class ACCalcMethodsClass
         ' -1, the old-race cleanup is skipped.
         ChangeRace(character, 0, globalvalues)
 
-        ' ChangeRace may have added refunds to PointsFree, so PointsUsed is derived from it
-        ' instead.
+        ' ChangeRace takes each refund off PointsUsed as well as adding it to PointsFree, so
+        ' deriving PointsUsed from PointsFree gives the same value.
         character.PointsUsed = character.Points - character.PointsFree
         GetCurrentValues(character, globalvalues)
 
@@ -97,8 +97,9 @@ Public Class ACCalcMethodsClass
             For nTrained = 0 To globalValues.Races(newRaceIndex).NTrained - 1
                 If character.Skills(globalValues.Races(newRaceIndex).Trained(nTrained)).Trained Then
                     ' A skill the player already bought that is now racial gets its training cost
-                    ' returned to PointsFree.
+                    ' returned to PointsFree and taken off PointsUsed.
                     character.PointsFree += globalValues.Skills(globalValues.Races(newRaceIndex).Trained(nTrained)).TrainPoints
+                    character.PointsUsed -= globalValues.Skills(globalValues.Races(newRaceIndex).Trained(nTrained)).TrainPoints
                     If character.Skills(globalValues.Races(newRaceIndex).Trained(nTrained)).Specd = True Then
                         character.NetSpecd -= globalValues.Skills(globalValues.Races(newRaceIndex).Trained(nTrained)).TrainPoints
                     End If
@@ -110,6 +111,7 @@ Public Class ACCalcMethodsClass
             For nSpecd = 0 To globalValues.Races(newRaceIndex).NSpecd - 1
                 If character.Skills(globalValues.Races(newRaceIndex).Specd(nSpecd)).Specd = True Then
                     character.PointsFree += globalValues.Skills(globalValues.Races(newRaceIndex).Specd(nSpecd)).SpecPoints
+                    character.PointsUsed -= globalValues.Skills(globalValues.Races(newRaceIndex).Specd(nSpecd)).SpecPoints
                     character.NetSpecd -= globalValues.Skills(globalValues.Races(newRaceIndex).Specd(nSpecd)).SpecPoints
                 Else
                     SpecSkill(character, globalValues.Races(newRaceIndex).Specd(nSpecd), globalValues)

@@ -16,6 +16,25 @@ Public Class MainFormTests
         Assert.Equal(12, form.CurrentChar.Level)
         Assert.Equal("12", form.LevelBoxCharTab.Text)
     End Sub
+    <Fact> Public Sub ResetCurrentSetsEachValueToTheBaseOfTheResetAttributes()
+        Leave(form, "ExpAttrArrayHandler_Validating", form.ExpAttrArray(0, 0), "100")
+        Leave(form, "ExpAttrArrayHandler_Validating", form.ExpAttrArray(1, 0), "80")
+        Assert.Equal("40", form.ExpAttrArray(6, 0).Text)
+        form.ResetCurrentButtonExpTab.PerformClick()
+        Assert.Equal("55", form.ExpAttrArray(0, 0).Text)
+        Assert.Equal("28", form.ExpAttrArray(6, 0).Text)
+        Assert.Equal("55", form.ExpAttrArray(7, 0).Text)
+        Assert.Equal(55, form.CurrentChar.Skills(22).Net)
+    End Sub
+
+    <Fact> Public Sub ABoughtSkillThatBecomesRacialGivesItsPointsBack()
+        form.CharSkillsCheckArray(1, 0).Checked = True
+        Assert.Equal("8", form.PointsUsedBoxCharTab.Text)
+        form.GharuButtonCharTab.Checked = True
+        Assert.Equal("0", form.PointsUsedBoxCharTab.Text)
+        Assert.Equal("50", form.PointsAvailBoxCharTab.Text)
+    End Sub
+
     <Fact> Public Sub CharmedSmithLeavesAssessPersonSpecialized()
         ACCalcMethodsClass.SpecSkill(form.CurrentChar, 30, form.INIFile.GlobalValues)
         form.AugsCheckArray(5, 1).Checked = True
@@ -44,5 +63,56 @@ Public Class SecondStartTests
         form.Close()
         Assert.True(form.IsDisposed)
         Assert.False(CType(ACCalcSharedClass.LoadObjectFile("CACCalc.ini"), ACCalcMainForm.ACCalcINIFileClass).UseXML)
+    End Sub
+End Class
+
+Public Class MenuTests
+    Inherits MainWindowTests
+
+    <Fact> Public Sub ResetIniBringsBackTheDefaultsAndANewCharacter()
+        form.SetSkillLevels(New String() {"2", "3"})
+        Leave(form, "CharNameBoxExpTab_Validating", form.CharNameBoxExpTab, "Alpha")
+        Answer(Sub() form.ResetINIMenutItem.PerformClick(), Sub(box) box.DialogResult = DialogResult.Yes)
+        Assert.Equal(0, form.INIFile.GlobalValues.RulesValues.MaxLevelSkillPoints)
+        Assert.Equal("", form.CurrentChar.Name)
+        Assert.Equal("", form.CharNameBoxExpTab.Text)
+    End Sub
+
+    <Fact> Public Sub AboutOpensItsBoxAndOkClosesIt()
+        Dim title As String = Nothing
+        Answer(Sub() form.AboutMenuItem.PerformClick(), Sub(box)
+                                                           title = box.Text
+                                                           CType(box, ACCalcAboutForm).OKButton.PerformClick()
+                                                       End Sub)
+        Assert.Equal("About", title)
+        Assert.Empty(Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal))
+    End Sub
+End Class
+
+Public Class IronGraniteTests
+    Inherits MainWindowTests
+
+    <Fact> Public Sub MaximumDamageAndTargetAlRefillTheDamageTables()
+        ' Defaults: BD 22, no BT, UA on with buffed skill 521, vulnerability 1, Shadow Step's 225 off the AL
+        Leave(form, "MaxBoxIGTab_Validating", form.MaxBoxIGTab, "30")
+        Leave(form, "ALBoxIGTab_Validating", form.ALBoxIGTab, "225")
+        Dim maxSkill As Double = 30 + 22 + 521 / 20
+        Assert.Equal(CStr(17 / 30), form.VarianceBoxIGTab.Text)
+        Assert.Equal(CStr(ACCalcMethodsClass.NetDamage(maxSkill, 17 / 30, 0.1, 2, 1, 1)), form.AvgDamUntinkedBoxIGTab.Text)
+        Assert.Equal("40", form.IGAvgArray(0, 10).Text)
+        Assert.Equal(CStr(ACCalcMethodsClass.NetDamage(maxSkill + 10, 17 / 30, 0.1, 2, 1, 1)), form.IGAvgArray(6, 10).Text)
+
+        Leave(form, "MaxTestBoxIGTab_Validating", form.MaxTestBoxIGTab, "50")
+        Assert.Equal(CStr(ACCalcMethodsClass.TestAL(50 + 26, 25)), form.ALTestBoxIGTab.Text)
+    End Sub
+
+    <Fact> Public Sub ReverseTinkFillsOneColumnAnIronUpToNTinks()
+        Leave(form, "RevMinBoxIGTab_Validating", form.RevMinBoxIGTab, "13")
+        Leave(form, "RevMaxBoxIGTab_Validating", form.RevMaxBoxIGTab, "26")
+        form.RevNTinksComboBoxIGTab.SelectedIndex = 2
+        Assert.Equal(New String() {"26", "25", "24", "23", "-"}, Enumerable.Range(0, 5).Select(Function(i) form.IGRevDamArray(0, i).Text).ToArray())
+        Assert.Equal("11.5", form.IGRevDamArray(1, 3).Text)
+        Assert.True(Enumerable.Range(0, 3).All(Function(i) form.IGRevDamArray(1, i).Text <> "-"))
+        Assert.Equal("-", form.IGRevDamArray(1, 4).Text)
     End Sub
 End Class

@@ -19,6 +19,18 @@ Public Module TestForm
         box.Text = text
         form.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, New Object() {box, New ComponentModel.CancelEventArgs})
     End Sub
+
+    ' Does what opens a modal dialog, and answers the dialog from a timer once it is open
+    Public Sub Answer(ByVal open As Action, ByVal answer As Action(Of Form))
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                       If dialog IsNot Nothing Then timer.Stop() : answer(dialog)
+                                   End Sub
+            timer.Start()
+            open()
+        End Using
+    End Sub
 End Module
 
 ''' <summary>
