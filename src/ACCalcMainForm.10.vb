@@ -399,6 +399,7 @@ Partial Public Class ACCalcMainForm
                 '************************************************************************************
                 'Reload Experience Files TAB: Here in case the exp files are load after OK is pressed
                 'Shows the level experience values
+                ExpFilesListBoxDataTab.SelectedIndex = -1
                 ExpFilesListBoxDataTab.SelectedIndex = 0
                 '************************************************************************************
 
@@ -510,6 +511,7 @@ Partial Public Class ACCalcMainForm
                 '************************************************************************************
                 'Reload Experience Files TAB: Here in case the exp files are load after OK is pressed
                 'Shows the primary attribute experience values
+                ExpFilesListBoxDataTab.SelectedIndex = -1
                 ExpFilesListBoxDataTab.SelectedIndex = 1
                 '************************************************************************************
 
@@ -614,6 +616,7 @@ Partial Public Class ACCalcMainForm
                 '************************************************************************************
                 'Reload Experience Files TAB: Here in case the exp files are load after OK is pressed
                 'Shows the secondary attribute experience values
+                ExpFilesListBoxDataTab.SelectedIndex = -1
                 ExpFilesListBoxDataTab.SelectedIndex = 2
                 '************************************************************************************
 
@@ -714,6 +717,7 @@ Partial Public Class ACCalcMainForm
                 '************************************************************************************
                 'Reload Experience Files TAB: Here in case the exp files are load after OK is pressed
                 'Shows the trained skill experience values
+                ExpFilesListBoxDataTab.SelectedIndex = -1
                 ExpFilesListBoxDataTab.SelectedIndex = 3
                 '************************************************************************************
 
@@ -813,6 +817,7 @@ Partial Public Class ACCalcMainForm
                 '************************************************************************************
                 'Reload Experience Files TAB: Here in case the exp files are load after OK is pressed
                 'Shows the specialized experience values
+                ExpFilesListBoxDataTab.SelectedIndex = -1
                 ExpFilesListBoxDataTab.SelectedIndex = 4
                 '************************************************************************************
 
@@ -877,7 +882,10 @@ Partial Public Class ACCalcMainForm
             Dim FileName As String = LoadFile.FileName
             Try
                 setTable(File.ReadAllLines(FileName))
-                If listIndex <> -1 Then ExpFilesListBoxDataTab.SelectedIndex = listIndex
+                If listIndex <> -1 Then
+                    ExpFilesListBoxDataTab.SelectedIndex = -1
+                    ExpFilesListBoxDataTab.SelectedIndex = listIndex
+                End If
                 INIFile.DefaultPath = ACCalcSharedClass.GetPath(FileName)
                 MsgBox("The " & description & " file: " & ACCalcSharedClass.GetFileName(FileName) & " has been loaded.")
             Catch

@@ -116,8 +116,8 @@ Partial Public Class ACCalcMainForm
                 CharSetChanged = False
 
             End If
-            SaveDialog.Dispose()
         End If
+        SaveDialog.Dispose()
     End Sub
     Private Sub OpenCharSetFile()
         Dim fileName As String

@@ -108,7 +108,7 @@ Partial Public Class ACCalcMainForm
                 CurrentOtherBoxAugTab.Text = CStr(CurrentChar.Augs(INIFile.GlobalValues.NAugs - 1).Exp)
                 ' Cancelling keeps focus in the box after the text is restored.
                 e.Cancel = True
-            ElseIf (CurrentChar.ExpFree + CurrentChar.ExpCreationSkills) < CLng(CurrentOtherBoxAugTab.Text) Then
+            ElseIf (CurrentChar.ExpFree + CurrentChar.Augs(INIFile.GlobalValues.NAugs - 1).Exp) < CLng(CurrentOtherBoxAugTab.Text) Then
                 MsgBox("You do not have enough free exp.  Please use the goal option.")
                 CurrentOtherBoxAugTab.Text = CStr(CurrentChar.Augs(INIFile.GlobalValues.NAugs - 1).Exp)
                 e.Cancel = True

@@ -45,11 +45,12 @@ Partial Public Class ACCalcMainForm
         Dim CurrentCBMult As Integer
 
         ' The floor of (base - 40) / 60 picks the ladder step. Base 300 gives 4 and a floor of
-        ' 1.75. Base 400 gives 6, which falls to Case Else and 2.5.
+        ' 1.75. Base 400 gives 6, which falls to Case Else and 2.5. Base below 160 gives 1 or
+        ' less, which takes the lowest floor, 1.1.
         Dim CurrentRRVuln As Integer = Math.Floor((BaseSkillRank - 40) / 60)
         Dim CurrentRRMin As Double
         Select Case CurrentRRVuln
-            Case 1 'So high base skills bleed into min RR vuln.
+            Case Is <= 1 'So high base skills bleed into min RR vuln.
                 CurrentRRMin = 1.1
             Case 2
                 CurrentRRMin = 1.25

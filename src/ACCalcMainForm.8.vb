@@ -455,7 +455,7 @@ Partial Public Class ACCalcMainForm
 
 #Region "Aug Handling"
 
-    Private Sub AugsBoxArrayHandler_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles CharAttrArrayHandler.Validating
+    Private Sub AugsBoxArrayHandler_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles AugsBoxArrayHandler.Validating
         Dim i As Integer = CInt(CType(sender, IndexedTextBox).Index)
         Dim j As Integer = CInt(CType(sender, IndexedTextBox).Index2)
 
@@ -482,7 +482,7 @@ Partial Public Class ACCalcMainForm
                         AugsBoxArray(i, j).Text = CStr(CurrentChar.Augs(i).Num)
                         e.Cancel = True
 
-                    ElseIf CurrentChar.ExpFree + CurrentChar.ExpCreationSkills < CInt(AugsBoxArray(i, j).Text) * CurrentChar.Augs(i).Exp Then
+                    ElseIf CurrentChar.ExpFree + CurrentChar.Augs(i).Num * CurrentChar.Augs(i).Exp < CInt(AugsBoxArray(i, j).Text) * CurrentChar.Augs(i).Exp Then
 
                         MsgBox("You do not have enough free exp.  Please use the goal option.")
                         AugsBoxArray(i, j).Text = CStr(CurrentChar.Augs(i).Num)

@@ -19,7 +19,7 @@ Partial Public Class ACCalcMainForm
 
 #Region " Form Control Arrays "
 
-    Private Sub AugsCheckArrayHandler_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CharSkillsCheckArrayHandler.CheckedChanged
+    Private Sub AugsCheckArrayHandler_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles AugsCheckArrayHandler.CheckedChanged
         ' Check boxes are numbered 7 to 17 to match the augmentation indexes in CurrentChar.Augs,
         ' but are stored from row 0 of AugsCheckArray. Subtracting 7 gives the array row, and
         ' adding 7 back gives the Augs index. For example, box 9 is row 2 and Augs(9).

@@ -18,6 +18,7 @@ Public Class ACCalcMethodsClass
 
         character.Name = ""
         character.Index = -1
+        character.Race = -1
         character.CreationSkills = 7
         character.Points = globalvalues.RulesValues.InitialSkillPoints
         character.PointsUsed = 0
@@ -54,8 +55,8 @@ Public Class ACCalcMethodsClass
             character.Augs(i).CopyAug(globalvalues.Augs(i))
         Next
 
-        ' Race is not reset above, so this call does nothing when Race is already 0. When Race is
-        ' -1, the old-race cleanup is skipped.
+        ' Race was reset to -1 above, so the old-race cleanup is skipped and race 0's racial
+        ' skills are trained on the fresh skill copies.
         ChangeRace(character, 0, globalvalues)
 
         ' ChangeRace takes each refund off PointsUsed as well as adding it to PointsFree, so
@@ -629,9 +630,9 @@ Public Class ACCalcMethodsClass
                 augsNeeded = True
             End If
         Next
-        ' Owning or planning any augmentation forces AugsLevel. The test reads the stored
-        ' GoalLevel, not the level just computed.
-        If augsNeeded = True And character.GoalLevel < globalvalues.RulesValues.AugsLevel Then
+        ' Owning or planning any augmentation raises the level just computed to at least
+        ' AugsLevel.
+        If augsNeeded = True And calcGoalLevel < globalvalues.RulesValues.AugsLevel Then
             calcGoalLevel = globalvalues.RulesValues.AugsLevel
         End If
 

@@ -189,6 +189,7 @@ Public Class ACCalcSharedClass
 
         Dim moneyFS As New System.IO.FileStream(fileName, IO.FileMode.Open)
         Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        formatter.Binder = New OwnTypesBinder
 
         Try
             Return formatter.Deserialize(moneyFS)
@@ -199,6 +200,19 @@ Public Class ACCalcSharedClass
         End Try
 
     End Function
+
+    ''' <summary>
+    ''' Lets a file build only the program's own classes, whatever assembly version it names.
+    ''' </summary>
+    Class OwnTypesBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            Dim ownType As Type = GetType(OwnTypesBinder).Assembly.GetType(typeName)
+            If ownType Is Nothing Then Throw New System.Runtime.Serialization.SerializationException("Not a type of this program: " & typeName)
+            Return ownType
+        End Function
+    End Class
 
     Shared Function CompareObjectSame(ByVal Object1 As Object, ByVal Object2 As Object) As Boolean
 

@@ -56,6 +56,9 @@ Public Class CharacterSetTests
         Dim fromBinary As ACCalcCharSetClass = CType(ACCalcSharedClass.LoadObjectFile("binary.cs"), ACCalcCharSetClass)
         Assert.Equal(2, fromBinary.NChars)
         Assert.True(ACCalcSharedClass.CompareObjectSame(form.CurrentCharSet.Chars(1), fromBinary.Chars(1)))
+        ' A file that holds other classes than the program's own is not read.
+        ACCalcSharedClass.SaveObjectFile("other.cs", New Collections.ArrayList)
+        Assert.Throws(Of Runtime.Serialization.SerializationException)(Function() ACCalcSharedClass.LoadObjectFile("other.cs"))
 
         ' XML keeps each value but not which strings were shared, so the XML of the loaded set is compared.
         ACCalcXMLFileClass.XMLSaveACCalcCharSetFile("saved.cs", form.CurrentCharSet)

@@ -48,6 +48,17 @@ Public Class MainFormTests
         Assert.Equal("1000", form.CurrentOtherBoxAugTab.Text)
         Assert.Equal("2500", form.GoalOtherBoxAugTab.Text)
     End Sub
+
+    <Fact> Public Sub ExpAlreadyHeldInAnAugCountsWhenItIsRaised()
+        form.INIFile.GlobalValues.NetLevelExp(49) = 1200000
+        Leave(form, "LevelBoxExpTab_Validating", form.LevelBoxExpTab, "50")
+        Leave(form, "AugsBoxArrayHandler_Validating", form.AugsBoxArray(0, 0), "1")
+        Answer(Sub() Leave(form, "AugsBoxArrayHandler_Validating", form.AugsBoxArray(0, 0), "2"), Sub(box) box.DialogResult = DialogResult.OK)
+        Assert.Equal(2, form.CurrentChar.Augs(0).Num)
+        Leave(form, "CurrentOtherBoxAugTab_Validating", form.CurrentOtherBoxAugTab, "100000")
+        Answer(Sub() Leave(form, "CurrentOtherBoxAugTab_Validating", form.CurrentOtherBoxAugTab, "150000"), Sub(box) box.DialogResult = DialogResult.OK)
+        Assert.Equal(150000L, form.CurrentChar.Augs(18).Exp)
+    End Sub
 End Class
 
 Public Class SecondStartTests
@@ -101,6 +112,10 @@ Public Class IronGraniteTests
         Assert.Equal(CStr(ACCalcMethodsClass.NetDamage(maxSkill, 17 / 30, 0.1, 2, 1, 1)), form.AvgDamUntinkedBoxIGTab.Text)
         Assert.Equal("40", form.IGAvgArray(0, 10).Text)
         Assert.Equal(CStr(ACCalcMethodsClass.NetDamage(maxSkill + 10, 17 / 30, 0.1, 2, 1, 1)), form.IGAvgArray(6, 10).Text)
+
+        ' Base skill below 100 takes the lowest RR floor, 1.1, for normal links.
+        Leave(form, "BaseSkillBoxIGTab_Validating", form.BaseSkillBoxIGTab, "50")
+        Assert.Equal(CStr(ACCalcMethodsClass.NetDamage(maxSkill, 17 / 30 * 0.8 ^ 9, 0.1, 2, 1.1, 1)), form.IGAvgArray(2, 0).Text)
 
         Leave(form, "MaxTestBoxIGTab_Validating", form.MaxTestBoxIGTab, "50")
         Assert.Equal(CStr(ACCalcMethodsClass.TestAL(50 + 26, 25)), form.ALTestBoxIGTab.Text)

@@ -14,6 +14,9 @@ Public Class MethodsTests
         Assert.Equal(character.Skills(19).Base + 5, character.Skills(19).Net)
         Assert.Equal(0, character.PointsUsed)
         Assert.Equal(50, character.PointsFree)
+        ' Started again while already an Aluvian, it gets its racial skill back.
+        ACCalcMethodsClass.NewChar(character, globals)
+        Assert.True(character.Skills(19).Trained)
     End Sub
 
     <Fact> Public Sub TrainingAndSpecializingChargeTheirPoints()
@@ -58,6 +61,18 @@ Public Class MethodsTests
         ACCalcMethodsClass.GetGoals(character, globals)
         Assert.Equal(3000L, character.GoalExp)
         Assert.Equal(5, character.GoalLevel)
+    End Sub
+
+    <Fact> Public Sub AnAugGoalMakesTheSkillPointLevelAtLeastAugsLevel()
+        Dim i As Integer
+        For i = 0 To 274
+            globals.NetLevelSkillPoints(i) = 50 + i
+        Next
+        Dim character As ACCalcCharClass = NewCharacter()
+        character.Augs(0).Goal = 1
+        Assert.Equal(50, ACCalcMethodsClass.GetSkillPointGoalLevel(character, globals))
+        character.PointsUsed = 110
+        Assert.Equal(61, ACCalcMethodsClass.GetSkillPointGoalLevel(character, globals))
     End Sub
 
     <Fact> Public Sub GoalToCurrentAddsTheAugGoalsToWhatIsHeld()
