@@ -1,7 +1,7 @@
 <Serializable()> Public Class ACCalcCharClass
     Public Name As String
     Public Index As Integer
-    Public Race As Integer = -1
+    Public Race As Integer
     Public CreationSkills As Integer
     Public Level As Integer
     Public GoalLevel As Integer

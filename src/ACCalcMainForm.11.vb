@@ -157,14 +157,7 @@ Partial Public Class ACCalcMainForm
                     ' the menu handlers starts out equal.
                     OriginalChar = CType(ACCalcSharedClass.CloneObject(CurrentChar), ACCalcCharClass)
                 Else
-                    CurrentChar = New ACCalcCharClass
-                    ACCalcMethodsClass.NewChar(CurrentChar, INIFile.GlobalValues)
-                    ' This fills the derived values before the snapshot is taken, so a fresh
-                    ' character does not count as changed.
-                    UpdateAll()
-                    OriginalChar = CType(ACCalcSharedClass.CloneObject(CurrentChar), ACCalcCharClass)
-                    ' -1 selects no entry, because the set has no characters.
-                    LoadCharLists(-1)
+                    StartNewChar()
                 End If
 
                 UpdateAll()
@@ -296,8 +289,11 @@ Partial Public Class ACCalcMainForm
     Private Sub StartNewChar()
         CurrentChar = New ACCalcCharClass
         ACCalcMethodsClass.NewChar(CurrentChar, INIFile.GlobalValues)
+        ' This fills the derived values before the snapshot is taken, so a fresh
+        ' character does not count as changed.
         UpdateAll()
         OriginalChar = CType(ACCalcSharedClass.CloneObject(CurrentChar), ACCalcCharClass)
+        ' -1 selects no entry, because the new character is not in the set.
         LoadCharLists(-1)
     End Sub
     Public Sub LoadCharLists(ByVal index As Integer)
