@@ -568,6 +568,9 @@ Partial Public Class ACCalcMainForm
     Private components As System.ComponentModel.IContainer
 #End Region
 
+#Region "Windows Form Designer generated code "
+#End Region
+
     ''' <summary>
     ''' Boolean fields start as False until code sets them.
     ''' </summary>
