@@ -208,7 +208,7 @@ Partial Public Class ACCalcMainForm
         Dim imbuebase As Boolean
         Dim salv As Integer
         Dim work As Double
-        Dim nelson As Double
+        Dim salvWork As Double
         Dim tmp As Integer
         Dim percent As Double
         'Get values
@@ -267,22 +267,22 @@ Partial Public Class ACCalcMainForm
                     ' and is painted yellow.
                     Select Case j Mod 4
                         Case 0
-                            nelson = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 90)
+                            salvWork = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 90)
                             SalvNeededWorkArray(i, j).BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(128, Byte), CType(128, Byte))
                         Case 1
-                            nelson = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 95)
+                            salvWork = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 95)
                             SalvNeededWorkArray(i, j).BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(128, Byte))
                         Case 2
-                            nelson = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 99)
+                            salvWork = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 99)
                             SalvNeededWorkArray(i, j).BackColor = System.Drawing.Color.LightBlue
                         Case 3
-                            nelson = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 99.9)
+                            salvWork = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 99.9)
                             SalvNeededWorkArray(i, j).BackColor = System.Drawing.Color.LightGreen
                     End Select
-                    SalvNeededWorkArray(i, j).Text = CStr(Round(nelson, 2))
+                    SalvNeededWorkArray(i, j).Text = CStr(Round(salvWork, 2))
                     ' Black overrides the target colour when the work needed is above 10, the same
                     ' upper limit the item work box accepts.
-                    If nelson > 10 Then
+                    If salvWork > 10 Then
                         SalvNeededWorkArray(i, j).BackColor = System.Drawing.Color.Black
                     End If
                     SalvNeededWorkArray(i, j).Visible = True
@@ -303,7 +303,7 @@ Partial Public Class ACCalcMainForm
                 diff = INIFile.GlobalValues.Salvage(salv - 1).Diff
                 imbue = INIFile.GlobalValues.Salvage(salv - 1).Imbue
                 'work needed (bundled together)
-                nelson = CDbl(SalvPercentWorkArray(i).Text)
+                salvWork = CDbl(SalvPercentWorkArray(i).Text)
                 SalvPercentDiffArray(i).Text = CStr(diff)
                 ' The five columns use the same base, +125, +250, +375 and +500 steps as the five
                 ' groups of the work-needed table.
@@ -322,7 +322,7 @@ Partial Public Class ACCalcMainForm
                             tmp = base + 500
                     End Select
                     'base percentage
-                    percent = GetPercentWork(work, i + 1, diff, imbue, tmp, nelson)
+                    percent = GetPercentWork(work, i + 1, diff, imbue, tmp, salvWork)
                     'Change UI stuff
                     SalvPercentChanceArray(i, j).Text = CStr(Round(percent * 100, 2)) & "%"
                     'Colors!

@@ -254,12 +254,12 @@ Partial Public Class ACCalcMainForm
         Dim i As Integer = CInt(CType(sender, IndexedTextBox).Index)
         Dim j As Integer = CInt(CType(sender, IndexedTextBox).Index2)
         ' Display row i does not have to be skill i. The label's Index gives the real skill
-        ' number, and every CurrentChar lookup below must use strow.
-        Dim strow As Integer = CInt(ExpSkillsLabelArray(i).Index)
+        ' number, and every CurrentChar lookup below must use skillIndex.
+        Dim skillIndex As Integer = CInt(ExpSkillsLabelArray(i).Index)
         Dim minValue As Integer
         Dim maxValue As Integer
         ' A hidden row holds no skill (Index -1), and Mono validates hidden boxes too when the form closes.
-        If strow = -1 Then Exit Sub
+        If skillIndex = -1 Then Exit Sub
 
         Select Case j
 
@@ -267,51 +267,51 @@ Partial Public Class ACCalcMainForm
 
                 ' Net may range from base up to base plus MaxSpecd or MaxTrained, depending on the
                 ' skill's specialised state.
-                minValue = CurrentChar.Skills(strow).Base
+                minValue = CurrentChar.Skills(skillIndex).Base
 
-                If CurrentChar.Skills(strow).Specd = True Then
-                    maxValue = CurrentChar.Skills(strow).Base + INIFile.GlobalValues.RulesValues.MaxSpecd
+                If CurrentChar.Skills(skillIndex).Specd = True Then
+                    maxValue = CurrentChar.Skills(skillIndex).Base + INIFile.GlobalValues.RulesValues.MaxSpecd
                 Else
-                    maxValue = CurrentChar.Skills(strow).Base + INIFile.GlobalValues.RulesValues.MaxTrained
+                    maxValue = CurrentChar.Skills(skillIndex).Base + INIFile.GlobalValues.RulesValues.MaxTrained
                 End If
 
                 If CheckValidInteger(ExpSkillsArray(i, j).Text, minValue, maxValue, True) = True Then
                     Dim temp As Integer = CInt(ExpSkillsArray(i, j).Text)
 
-                    If CheckNetExpSkill(CurrentChar, strow, temp, INIFile.GlobalValues) = True Then
-                        CurrentChar.Skills(strow).Net = temp
+                    If CheckNetExpSkill(CurrentChar, skillIndex, temp, INIFile.GlobalValues) = True Then
+                        CurrentChar.Skills(skillIndex).Net = temp
                         'For grins I'll lock the goal exp to the net exp if it's less than the net 
-                        If CurrentChar.Skills(strow).GoalNet < CurrentChar.Skills(strow).Net Then
-                            CurrentChar.Skills(strow).GoalNet = CurrentChar.Skills(strow).Net
+                        If CurrentChar.Skills(skillIndex).GoalNet < CurrentChar.Skills(skillIndex).Net Then
+                            CurrentChar.Skills(skillIndex).GoalNet = CurrentChar.Skills(skillIndex).Net
                         End If
                         ClearGoalExp(CurrentChar, INIFile.GlobalValues)
                         UpdateAll()
                     Else
                         MsgBox("Given your current level, the net experience used is greater than that available.")
-                        ExpSkillsArray(i, j).Text = CStr(CurrentChar.Skills(strow).Net)
+                        ExpSkillsArray(i, j).Text = CStr(CurrentChar.Skills(skillIndex).Net)
                         e.Cancel = True
                     End If
                 Else
-                    ExpSkillsArray(i, j).Text = CStr(CurrentChar.Skills(strow).Net)
+                    ExpSkillsArray(i, j).Text = CStr(CurrentChar.Skills(skillIndex).Net)
                     e.Cancel = True
                 End If
 
             Case 2
 
-                minValue = CurrentChar.Skills(strow).Net
+                minValue = CurrentChar.Skills(skillIndex).Net
 
-                If CurrentChar.Skills(strow).Specd = True Then
-                    maxValue = CurrentChar.Skills(strow).MaxSpecd
+                If CurrentChar.Skills(skillIndex).Specd = True Then
+                    maxValue = CurrentChar.Skills(skillIndex).MaxSpecd
                 Else
-                    maxValue = CurrentChar.Skills(strow).MaxTrained
+                    maxValue = CurrentChar.Skills(skillIndex).MaxTrained
                 End If
 
                 If CheckValidInteger(ExpSkillsArray(i, j).Text, minValue, maxValue, True) = True Then
-                    CurrentChar.Skills(strow).GoalNet = CInt(ExpSkillsArray(i, j).Text)
+                    CurrentChar.Skills(skillIndex).GoalNet = CInt(ExpSkillsArray(i, j).Text)
                     ClearGoalExp(CurrentChar, INIFile.GlobalValues)
                     UpdateAll()
                 Else
-                    ExpSkillsArray(i, j).Text = CStr(CurrentChar.Skills(strow).GoalNet)
+                    ExpSkillsArray(i, j).Text = CStr(CurrentChar.Skills(skillIndex).GoalNet)
                     e.Cancel = True
                 End If
 

@@ -73,9 +73,9 @@ Partial Public Class ACCalcMainForm
     Public SalvPercentDiffArray(10) As ACCalcSharedClass.IndexedTextBox     ' Salvaging Percentages Table, difficulty textbox array
     Public SalvPercentWorkArray(10) As ACCalcSharedClass.IndexedTextBox     ' Salvaging Percentages Table, skill needed textbox array
     Public SalvPercentChanceArray(10, 5) As ACCalcSharedClass.IndexedTextBox    ' Salvaging Percentages Table, percent chances textbox array
-    Public IGValuesArray(10, 25) As ACCalcSharedClass.IndexedTextBox        ' Improvised Grenades, Values array
-    Public IGAvgArray(7, 11) As ACCalcSharedClass.IndexedTextBox        ' Improvised Grenades, Averages array
-    Public IGRevDamArray(2, 11) As ACCalcSharedClass.IndexedTextBox     ' Improvised Grenades, Reverse Damage array
+    Public IGValuesArray(10, 25) As ACCalcSharedClass.IndexedTextBox        ' Iron-Granite tab, Values array
+    Public IGAvgArray(7, 11) As ACCalcSharedClass.IndexedTextBox        ' Iron-Granite tab, Averages array
+    Public IGRevDamArray(2, 11) As ACCalcSharedClass.IndexedTextBox     ' Iron-Granite tab, Reverse Damage array
 
 
 End Class

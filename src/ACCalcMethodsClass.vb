@@ -767,7 +767,7 @@ Public Class ACCalcMethodsClass
         Dim adjustChar, maxPointsChar As New ACCalcCharClass
         Dim goalAttr As New ACCalcCharAttrClass
         Dim nAttr, nSkill, nLevel, charGoalLevel As Integer
-        Dim numWays As Long
+        Dim expNeeded As Long
 
         NewChar(adjustChar, globalvalues)
         NewChar(maxPointsChar, globalvalues)
@@ -827,11 +827,11 @@ Public Class ACCalcMethodsClass
         Next
 
         'then set the exp level that will be needed to reach the goals
-        numWays = character.ExpUsed + character.GoalExp
+        expNeeded = character.ExpUsed + character.GoalExp
 
         charGoalLevel = globalvalues.RulesValues.MaxLevel
         For nLevel = character.Level - 1 To globalvalues.RulesValues.MaxLevel - 1
-            If numWays <= globalvalues.NetLevelExp(nLevel) Then
+            If expNeeded <= globalvalues.NetLevelExp(nLevel) Then
                 charGoalLevel = nLevel + 1
                 Exit For
             End If
@@ -907,15 +907,15 @@ Public Class ACCalcMethodsClass
     Public Shared Sub UpdateSkillGoal(ByRef character As ACCalcCharClass, ByVal globalvalues As ACCalcGlobalsClass)
         'Gets the goal Exp needed to go the given nets
         'And sets the new min goal level
-        Dim levelAchent, calcGoalLevel, nLevel As Integer
-        Dim numWays As Long
+        Dim expGoalLevel, calcGoalLevel, nLevel As Integer
+        Dim expNeeded As Long
 
-        numWays = character.ExpUsed + character.GoalExp
+        expNeeded = character.ExpUsed + character.GoalExp
 
-        levelAchent = globalvalues.RulesValues.MaxLevel
+        expGoalLevel = globalvalues.RulesValues.MaxLevel
         For nLevel = character.Level - 1 To globalvalues.RulesValues.MaxLevel - 1
-            If numWays <= globalvalues.NetLevelExp(nLevel) Then
-                levelAchent = nLevel + 1
+            If expNeeded <= globalvalues.NetLevelExp(nLevel) Then
+                expGoalLevel = nLevel + 1
                 Exit For
             End If
         Next
@@ -924,7 +924,7 @@ Public Class ACCalcMethodsClass
 
         ' Uses the stored GoalExp instead of rerunning the attribute search. The goal level never
         ' drops below the current level.
-        character.GoalLevel = Math.Max(calcGoalLevel, levelAchent)
+        character.GoalLevel = Math.Max(calcGoalLevel, expGoalLevel)
 
         character.GoalLevel = Math.Max(character.GoalLevel, character.Level)
 
@@ -933,14 +933,14 @@ Public Class ACCalcMethodsClass
     Public Shared Sub GetGoals(ByRef character As ACCalcCharClass, ByVal globalvalues As ACCalcGlobalsClass)
         'Gets and sets the goal level of the character
 
-        Dim calcGoalLevel, levelAchent As Integer
+        Dim calcGoalLevel, expGoalLevel As Integer
 
         calcGoalLevel = GetSkillPointGoalLevel(character, globalvalues)
         ' Runs the full attribute search, which also rewrites the goal experience values and
         ' primary goal Nets.
-        levelAchent = GetExpGoalLevel(character, globalvalues)
+        expGoalLevel = GetExpGoalLevel(character, globalvalues)
 
-        character.GoalLevel = Math.Max(calcGoalLevel, levelAchent)
+        character.GoalLevel = Math.Max(calcGoalLevel, expGoalLevel)
         character.GoalLevel = Math.Max(character.GoalLevel, character.Level)
     End Sub
 

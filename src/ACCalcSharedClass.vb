@@ -172,14 +172,14 @@ Public Class ACCalcSharedClass
 
     Shared Sub SaveObjectFile(ByVal fileName As String, ByVal saveObject As Object)
 
-        Dim moneyFS As New System.IO.FileStream(fileName, IO.FileMode.Create)
+        Dim fileStream As New System.IO.FileStream(fileName, IO.FileMode.Create)
         Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
         Try
-            formatter.Serialize(moneyFS, saveObject)
+            formatter.Serialize(fileStream, saveObject)
 
         Finally
-            moneyFS.Close()
+            fileStream.Close()
 
         End Try
 
@@ -187,15 +187,15 @@ Public Class ACCalcSharedClass
 
     Shared Function LoadObjectFile(ByVal fileName As String) As Object
 
-        Dim moneyFS As New System.IO.FileStream(fileName, IO.FileMode.Open)
+        Dim fileStream As New System.IO.FileStream(fileName, IO.FileMode.Open)
         Dim formatter As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         formatter.Binder = New OwnTypesBinder
 
         Try
-            Return formatter.Deserialize(moneyFS)
+            Return formatter.Deserialize(fileStream)
 
         Finally
-            moneyFS.Close()
+            fileStream.Close()
 
         End Try
 
