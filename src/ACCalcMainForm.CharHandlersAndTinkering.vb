@@ -235,7 +235,7 @@ Partial Public Class ACCalcMainForm
             salv = SalvNeededTypeArray(i).SelectedIndex
             'Figure numbers first
             If salv = 0 Or salv = -1 Then 'None or no selection
-                SalvNeededDiffArray(i).Text = CStr(0)
+                SalvNeededDiffArray(i).Text = "0"
                 For j = 0 To 19
                     SalvNeededWorkArray(i, j).Visible = False
                 Next j
@@ -268,10 +268,10 @@ Partial Public Class ACCalcMainForm
                     Select Case j Mod 4
                         Case 0
                             salvWork = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 90)
-                            SalvNeededWorkArray(i, j).BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(128, Byte), CType(128, Byte))
+                            SalvNeededWorkArray(i, j).BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Case 1
                             salvWork = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 95)
-                            SalvNeededWorkArray(i, j).BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(128, Byte))
+                            SalvNeededWorkArray(i, j).BackColor = System.Drawing.Color.FromArgb(255, 255, 128)
                         Case 2
                             salvWork = GetWorkNeeded(work, i + 1, diff, imbue, tmp, 99)
                             SalvNeededWorkArray(i, j).BackColor = System.Drawing.Color.LightBlue
@@ -294,7 +294,7 @@ Partial Public Class ACCalcMainForm
         For i = 0 To 9 '"Percentage" part
             salv = SalvPercentTypeArray(i).SelectedIndex
             If salv = 0 Or salv = -1 Then 'None or none selected
-                SalvPercentDiffArray(i).Text = CStr(0)
+                SalvPercentDiffArray(i).Text = "0"
                 For j = 0 To 4
                     SalvPercentChanceArray(i, j).Visible = False
                 Next j
@@ -331,9 +331,9 @@ Partial Public Class ACCalcMainForm
                         ' limit up to its own. 0.9876 falls in the <= 0.99 band and is painted
                         ' yellow.
                         Case Is <= 0.95
-                            SalvPercentChanceArray(i, j).BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(128, Byte), CType(128, Byte))
+                            SalvPercentChanceArray(i, j).BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
                         Case Is <= 0.99
-                            SalvPercentChanceArray(i, j).BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(128, Byte))
+                            SalvPercentChanceArray(i, j).BackColor = System.Drawing.Color.FromArgb(255, 255, 128)
                         Case Is <= 0.999
                             SalvPercentChanceArray(i, j).BackColor = System.Drawing.Color.LightBlue
                         Case Else
@@ -351,7 +351,7 @@ Partial Public Class ACCalcMainForm
         If Not (CheckValidDecimal(ItemWorkBoxTinkerTab.Text, 1, 10, True)) Then
             ' Text that is not a number from 1 to 10 is replaced with 8, and the tables are
             ' recalculated either way.
-            ItemWorkBoxTinkerTab.Text = CStr(8)
+            ItemWorkBoxTinkerTab.Text = "8"
         End If
         CalculateTinkers()
     End Sub

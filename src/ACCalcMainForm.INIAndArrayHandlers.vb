@@ -40,7 +40,7 @@ Partial Public Class ACCalcMainForm
         LoadCharLists(-1)
 
         'Tinkering
-        ItemWorkBoxTinkerTab.Text = CStr(8)
+        ItemWorkBoxTinkerTab.Text = "8"
         BaseSkillBoxTinkerTab.Text = CStr(INIFile.BaseSkill)
         BrillianceCheckTinkerTab.Checked = True
         For i = 0 To 9
@@ -51,18 +51,18 @@ Partial Public Class ACCalcMainForm
 
         'In-Game Shield
         LoadSalvageNames()
-        MaxBoxIGTab.Text = CStr(26)
-        MinBoxIGTab.Text = CStr(13)
+        MaxBoxIGTab.Text = "26"
+        MinBoxIGTab.Text = "13"
         VarianceBoxIGTab.Text = CStr(0.5)
-        BaseSkillBoxIGTab.Text = CStr(429)
-        BuffedSkillBoxIGTab.Text = CStr(521)
-        BDBoxIGTab.Text = CStr(22)
-        BTBoxIGTab.Text = CStr(0)
-        VulnBoxIGTab.Text = CStr(1)
-        ImpBoxIGTab.Text = CStr(225)
-        MaxTestBoxIGTab.Text = CStr(48)
-        CritTestBoxIGTab.Text = CStr(25)
-        ALBoxIGTab.Text = CStr(500)
+        BaseSkillBoxIGTab.Text = "429"
+        BuffedSkillBoxIGTab.Text = "521"
+        BDBoxIGTab.Text = "22"
+        BTBoxIGTab.Text = "0"
+        VulnBoxIGTab.Text = "1"
+        ImpBoxIGTab.Text = "225"
+        MaxTestBoxIGTab.Text = "48"
+        CritTestBoxIGTab.Text = "25"
+        ALBoxIGTab.Text = "500"
         UACheckBoxIGTab.Checked = True
         'Update AL
         Dim UDebuffTemp As Double
@@ -81,8 +81,8 @@ Partial Public Class ACCalcMainForm
         BTComboBoxIGTab.SelectedIndex = 0
         VulnComboBoxIGTab.SelectedIndex = 0
         ImpComboBoxIGTab.SelectedIndex = 7
-        RevMaxBoxIGTab.Text = CStr(26)
-        RevMinBoxIGTab.Text = CStr(13)
+        RevMaxBoxIGTab.Text = "26"
+        RevMinBoxIGTab.Text = "13"
 
     End Sub
     Private Sub LoadINI(ByVal useDefaults As Boolean, Optional ByVal currentINIPath As String = "")

@@ -372,14 +372,14 @@ Partial Public Class ACCalcMainForm
         If (CurrentChar.ExpUsed + CurrentChar.GoalExp > CurrentChar.Exp) Then
             GoalExpBoxExpTab.Text = CStr(CurrentChar.ExpUsed + CurrentChar.GoalExp)
         Else
-            GoalExpBoxExpTab.Text = CStr(0)
+            GoalExpBoxExpTab.Text = "0"
         End If
         ' Free experience still needed is GoalExp minus unspent experience, floored at 0. With
         ' GoalExp 500, Exp 1200 and ExpUsed 1000, this gives 500 - 200 = 300.
         If (CurrentChar.GoalExp - (CurrentChar.Exp - CurrentChar.ExpUsed) > 0) Then
             NeededFreeExpBoxExpTab.Text = CStr(CurrentChar.GoalExp - (CurrentChar.Exp - CurrentChar.ExpUsed))
         Else
-            NeededFreeExpBoxExpTab.Text = CStr(0)
+            NeededFreeExpBoxExpTab.Text = "0"
         End If
 
         '##############################################################

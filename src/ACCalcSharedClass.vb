@@ -3,13 +3,13 @@ Public Class ACCalcSharedClass
     Public Shared Function GetBackColor(ByVal num As Double, Optional ByVal usegray As Boolean = False) As Color
 
         If usegray = True Then
-            Return System.Drawing.Color.FromArgb(CType(192, Byte), CType(192, Byte), CType(192, Byte))
+            Return System.Drawing.Color.FromArgb(192, 192, 192)
 
         ElseIf num < 0 Then
-            Return System.Drawing.Color.FromArgb(CType(255, Byte), CType(192, Byte), CType(192, Byte))
+            Return System.Drawing.Color.FromArgb(255, 192, 192)
 
         ElseIf num > 0 Then
-            Return System.Drawing.Color.FromArgb(CType(192, Byte), CType(255, Byte), CType(192, Byte))
+            Return System.Drawing.Color.FromArgb(192, 255, 192)
 
         Else
             Return Nothing
@@ -387,7 +387,7 @@ Public Class ACCalcSharedClass
 
         RoundedNumber = Math.Floor(CDbl(Math.Abs(val) * RoundingDigit + 0.5D))
 
-        Return ((CType(tempflag, Decimal) * RoundedNumber) / RoundingDigit)
+        Return ((tempflag * RoundedNumber) / RoundingDigit)
 
     End Function
 
