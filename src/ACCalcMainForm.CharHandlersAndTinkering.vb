@@ -426,8 +426,10 @@ Partial Public Class ACCalcMainForm
     'Loads the salvage names from the ini file into the various combo boxes/list box on the tinkerer tab
     Private Sub LoadSalvageNames()
         Dim i As Integer
-        ' With no salvage defined the boxes are left untouched, because setting SelectedIndex to 0
-        ' on an empty list would throw.
+        ' With no salvage defined, as after Reset INI, the boxes are only emptied, because setting
+        ' SelectedIndex to 0 on an empty list would throw. The list box's selection is cleared
+        ' first so that its handler clears the description, and the combo boxes' text is cleared
+        ' because emptying their lists leaves it.
         If INIFile.GlobalValues.RulesValues.NSalvage > 0 Then
             'Only load the salvage boxes with the salvage names and make it so that
             'the top (none selected) option is always attempted (avoids index -1 error)
@@ -440,6 +442,15 @@ Partial Public Class ACCalcMainForm
                 SalvNeededTypeArray(i).SelectedIndex = 0
                 LoadSalvageComboBox(SalvPercentTypeArray(i))
                 SalvPercentTypeArray(i).SelectedIndex = 0
+            Next i
+        Else
+            SalvageDescriptionListBoxTinkerTab.SelectedIndex = -1
+            SalvageDescriptionListBoxTinkerTab.Items.Clear()
+            For i = 0 To 9
+                SalvNeededTypeArray(i).Items.Clear()
+                SalvNeededTypeArray(i).Text = ""
+                SalvPercentTypeArray(i).Items.Clear()
+                SalvPercentTypeArray(i).Text = ""
             Next i
         End If
     End Sub

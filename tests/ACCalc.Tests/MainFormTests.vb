@@ -83,10 +83,24 @@ Public Class MenuTests
     <Fact> Public Sub ResetIniBringsBackTheDefaultsAndANewCharacter()
         form.SetSkillLevels(New String() {"2", "3"})
         Leave(form, "CharNameBoxExpTab_Validating", form.CharNameBoxExpTab, "Alpha")
+        form.MainTabControl.SelectedTab = form.TinkerTab
+        form.SetSalvage(New String() {"Iron, 1, False, Raises maximum damage"})
+        form.SalvNeededTypeArray(0).SelectedIndex = 1
+        form.SalvPercentTypeArray(0).SelectedIndex = 1
+        Assert.True(form.SalvNeededWorkArray(0, 0).Visible)
         Answer(Sub() form.ResetINIMenutItem.PerformClick(), Sub(box) box.DialogResult = DialogResult.Yes)
         Assert.Equal(0, form.INIFile.GlobalValues.RulesValues.MaxLevelSkillPoints)
         Assert.Equal("", form.CurrentChar.Name)
         Assert.Equal("", form.CharNameBoxExpTab.Text)
+
+        ' The Tinkering tab holds no salvage any more, as on a start with a new INI, and recalculates.
+        Assert.Empty(form.SalvageDescriptionListBoxTinkerTab.Items)
+        Assert.Equal("", form.SalvageDescriptionBoxTinkerTab.Text)
+        Assert.Empty(form.SalvNeededTypeArray(0).Items)
+        Assert.Equal("", form.SalvPercentTypeArray(0).Text)
+        Assert.False(form.SalvNeededWorkArray(0, 0).Visible)
+        Leave(form, "BaseSkillBoxTinkerTab_Validating", form.BaseSkillBoxTinkerTab, "100")
+        Assert.False(form.SalvPercentChanceArray(0, 0).Visible)
     End Sub
 
     <Fact> Public Sub AboutOpensItsBoxAndOkClosesIt()
