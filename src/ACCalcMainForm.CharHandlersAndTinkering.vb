@@ -429,7 +429,8 @@ Partial Public Class ACCalcMainForm
         ' With no salvage defined, as after Reset INI, the boxes are only emptied, because setting
         ' SelectedIndex to 0 on an empty list would throw. The list box's selection is cleared
         ' first so that its handler clears the description, and the combo boxes' text is cleared
-        ' because emptying their lists leaves it.
+        ' because emptying their lists leaves it. Emptying them raises no SelectedIndexChanged,
+        ' so the tables are recalculated here.
         If INIFile.GlobalValues.RulesValues.NSalvage > 0 Then
             'Only load the salvage boxes with the salvage names and make it so that
             'the top (none selected) option is always attempted (avoids index -1 error)
@@ -452,6 +453,7 @@ Partial Public Class ACCalcMainForm
                 SalvPercentTypeArray(i).Items.Clear()
                 SalvPercentTypeArray(i).Text = ""
             Next i
+            CalculateTinkers()
         End If
     End Sub
 

@@ -178,10 +178,7 @@ Partial Public Class ACCalcMainForm
 
                 NewChar(CurrentChar, INIFile.GlobalValues)
                 UpdateAll()
-                ' The reset tables hold no salvage. Emptying the Type boxes raises no
-                ' SelectedIndexChanged, so the Tinkering tables are recalculated here.
                 LoadSalvageNames()
-                CalculateTinkers()
 
             Case MsgBoxResult.No
             Case Else
